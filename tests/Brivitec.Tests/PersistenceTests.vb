@@ -1,7 +1,3 @@
-Imports System.IO
-Imports System.Runtime.Serialization.Formatters.Binary
-Imports System.Xml.Serialization
-
 Public Class PersistenceTests
 
     Private Shared Function Filled() As iecloneDataSet

@@ -1,5 +1,3 @@
-Imports System.Collections.Specialized
-
 Public Class SettingsTests
 
     <Fact>
